@@ -25,6 +25,10 @@ Public Class frmMain
         ' These checks run even when opening failed above, since the Catch only shows a message.
         DataCon.CheckSetupTable()
         DataCon.SetupVerEQ()
+        If My.Application.CommandLineArgs.Contains("/EncChk") Then
+            EncChk.MdiParent = Me
+            EncChk.Show()
+        End If
 
         ' ShowDialog blocks until the registration form closes, so the dictionary view opens only
         ' afterwards.

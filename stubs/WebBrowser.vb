@@ -1,0 +1,54 @@
+' Stand-in for the HTML renderer behind WebBrowser, which Mono does not have here. It keeps the
+' HTML it is given in DocumentText and shows it as plain text, tags dropped.
+Namespace Global.System.Windows.Forms
+
+    Public Class WebBrowser
+        Inherits TextBox
+        Public IsWebBrowserContextMenuEnabled As Boolean = True
+        Private Html As String = ""
+
+        Public Sub New()
+            Multiline = True
+            [ReadOnly] = True
+            ScrollBars = ScrollBars.Vertical
+        End Sub
+
+        Public Property DocumentText As String
+            Get
+                Return Html
+            End Get
+            Set(ByVal value As String)
+                Html = value
+                Dim t = Global.System.Text.RegularExpressions.Regex.Replace(value, "<(br|hr|/p|/tr|/h\d|/table)[^>]*>", vbCrLf, Global.System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+                t = Global.System.Text.RegularExpressions.Regex.Replace(t, "<(td|/td)[^>]*>", " ", Global.System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+                t = Global.System.Text.RegularExpressions.Regex.Replace(t, "<title>.*?</title>|<[^>]*>", "", Global.System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+                MyBase.Text = Net.WebUtility.HtmlDecode(t)
+            End Set
+        End Property
+
+        Public Sub Navigate(ByVal url As String)
+            If url.StartsWith("file:///") Then
+                DocumentText = IO.File.ReadAllText(url.Substring(8).Replace("\"c, IO.Path.DirectorySeparatorChar))
+            Else
+                DocumentText = ""
+            End If
+        End Sub
+
+        Public ReadOnly Property Document As WebBrowserDocument
+            Get
+                Return New WebBrowserDocument(Me)
+            End Get
+        End Property
+
+        Public Class WebBrowserDocument
+            Private Owner As WebBrowser
+            Friend Sub New(ByVal o As WebBrowser)
+                Owner = o
+            End Sub
+            Public Sub Write(ByVal html As String)
+                Owner.DocumentText &= html
+            End Sub
+        End Class
+    End Class
+
+End Namespace
