@@ -12,10 +12,10 @@ Module DataCon
     ''' </summary>
     Public Con As New OleDbConnection
     ''' <summary>
-    ''' Read once, when the module is first used; it is the process working directory, which is not
-    ''' necessarily the folder holding the executable.
+    ''' Read once, when the module is first used; it is the folder holding the executable, whatever
+    ''' the process working directory.
     ''' </summary>
-    Public CurDirPath As String = IO.Directory.GetCurrentDirectory
+    Public CurDirPath As String = My.Application.Info.DirectoryPath
     Public VersInf As Integer = 1
     'Setup Tabel Data
     Public StpEnglishFontName As String = "Arial"
@@ -75,6 +75,7 @@ Module DataCon
                 MsgBox("Problem in Setup File")
             End Try
         End If
+        SetCheckRead.Close()
     End Sub
     ''' <summary>
     ''' Swaps each listed letter for its own symbol, one String.Replace per letter over the whole
@@ -317,5 +318,6 @@ Module DataCon
             StpSearchMode = SetCheckRead("SearchMode")
             StpSearchInterval = SetCheckRead("SearchInterval")
         End If
+        SetCheckRead.Close()
     End Sub
 End Module

@@ -61,7 +61,7 @@ Public Class EncChk
         Cmd.Connection = DataCon.Con
         Cmd.CommandText = "Select Max(ID) as MaxID From EnglishToUrdu"
         Dim Rd As OleDbDataReader = Cmd.ExecuteReader
-        If (Rd.Read) Then
+        If (Rd.Read) AndAlso Not IsDBNull(Rd("MaxID")) Then
             ' Maximum is set to the largest ID so that ProgressBar1.Value = ID can track the walk;
             ' with IDs 1 to 400, row 200 fills half the bar.
             ProgressBar1.Maximum = Rd("MaxID")
@@ -99,6 +99,7 @@ Public Class EncChk
                 MsgBox("Saving Failed... " & ex.ToString)
             End Try
         End While
+        Rd.Close()
         MsgBox("Process Completed Successfully")
         ProgressBar1.Value = 0
     End Sub
@@ -113,7 +114,7 @@ Public Class EncChk
         Cmd.Connection = DataCon.Con
         Cmd.CommandText = "Select Max(ID) as MaxID From EnglishToUrdu"
         Dim Rd As OleDbDataReader = Cmd.ExecuteReader
-        If (Rd.Read) Then
+        If (Rd.Read) AndAlso Not IsDBNull(Rd("MaxID")) Then
             ProgressBar1.Maximum = Rd("MaxID")
         End If
         Rd.Close()
@@ -138,6 +139,7 @@ Public Class EncChk
                 MsgBox("Difference found in UM at ID # " & ID.ToString)
             End If
         End While
+        Rd.Close()
         MsgBox("Process Completed Successfully")
         ProgressBar1.Value = 0
     End Sub
@@ -152,7 +154,7 @@ Public Class EncChk
         Cmd.Connection = DataCon.Con
         Cmd.CommandText = "Select Max(ID) as MaxID From UrduToEnglish"
         Dim Rd As OleDbDataReader = Cmd.ExecuteReader
-        If (Rd.Read) Then
+        If (Rd.Read) AndAlso Not IsDBNull(Rd("MaxID")) Then
             ProgressBar1.Maximum = Rd("MaxID")
         End If
         Rd.Close()
@@ -183,6 +185,7 @@ Public Class EncChk
                 MsgBox("Saving Failed... " & ex.ToString)
             End Try
         End While
+        Rd.Close()
         MsgBox("Process Completed Successfully")
         ProgressBar1.Value = 0
     End Sub
@@ -197,7 +200,7 @@ Public Class EncChk
         Cmd.Connection = DataCon.Con
         Cmd.CommandText = "Select Max(ID) as MaxID From UrduToEnglish"
         Dim Rd As OleDbDataReader = Cmd.ExecuteReader
-        If (Rd.Read) Then
+        If (Rd.Read) AndAlso Not IsDBNull(Rd("MaxID")) Then
             ProgressBar1.Maximum = Rd("MaxID")
         End If
         Rd.Close()
@@ -220,6 +223,7 @@ Public Class EncChk
                 MsgBox("Difference found in UM at ID # " & ID.ToString)
             End If
         End While
+        Rd.Close()
         MsgBox("Process Completed Successfully")
         ProgressBar1.Value = 0
     End Sub

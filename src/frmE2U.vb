@@ -70,9 +70,7 @@ Public Class frmE2U
         ' An empty box clears the list and shows a prompt in the browser.
         If Str = "" Then
             EnglishList.Items.Clear()
-            BrowserTab.Navigate("about:blank")
-            BrowserTab.Document.Write("Please Write Any Word")
-            BrowserTab.Refresh()
+            BrowserTab.DocumentText = "Please Write Any Word"
         End If
         If Not Str.Trim = "" Then
             Cm = New OleDbCommand
@@ -96,9 +94,7 @@ Public Class frmE2U
             Dr = Cm.ExecuteReader()
             EnglishList.Items.Clear()
             If Not Dr.HasRows Then
-                BrowserTab.Navigate("about:blank")
-                BrowserTab.Document.Write("Found 0 Result")
-                BrowserTab.Refresh()
+                BrowserTab.DocumentText = "Found 0 Result"
             End If
             PrevStr = ""
             ' DISTINCT covers id as well, so one word can return several rows. Only consecutive
@@ -109,6 +105,7 @@ Public Class frmE2U
                     PrevStr = Dr("EnglishWord")
                 End If
             Loop
+            Dr.Close()
             If Not EnglishList.Items.Count = 0 Then
                 ' Selecting the first item raises SelectedIndexChanged, which renders its meaning.
                 EnglishList.SelectedIndex = 0
@@ -148,11 +145,10 @@ Public Class frmE2U
                 Str = Str & "</table>"
                 Str = Str & "<hr>"
             Loop
+            Dr.Close()
             Str = Str & "</body></html>"
-            ' Loading about:blank first gives the browser a document to write the HTML into.
-            BrowserTab.Navigate("about:blank")
-            BrowserTab.Document.Write(Str)
-            BrowserTab.Refresh()
+            ' DocumentText loads the page once the browser is ready, even before its first page.
+            BrowserTab.DocumentText = Str
         End If
     End Sub
 

@@ -21,8 +21,10 @@ Public Class frmMain
             DataCon.Con.Open()
         Catch A As Exception
             MsgBox("There is a Problem in Data Path.")
+            ' Nothing can be looked up without the data, so the window closes after the message.
+            Me.Close()
+            Exit Sub
         End Try
-        ' These checks run even when opening failed above, since the Catch only shows a message.
         DataCon.CheckSetupTable()
         DataCon.SetupVerEQ()
         If My.Application.CommandLineArgs.Contains("/EncChk") Then

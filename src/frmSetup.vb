@@ -34,6 +34,7 @@ Public Class frmSetup
             SearchMode.Text = Dr!SearchMode
             SearchInterval.Text = Dr!SearchInterval
         End If
+        Dr.Close()
     End Sub
 
     Private Sub btnUrduFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUrduFont.Click

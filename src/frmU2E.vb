@@ -67,9 +67,7 @@ Public Class frmU2E
         If MainWord = "" Then
             UrduList.Items.Clear()
             'Web Page Start
-            BrowserTab.Navigate("about:blank")
-            BrowserTab.Document.Write("Please Write Any Word")
-            BrowserTab.Refresh()
+            BrowserTab.DocumentText = "Please Write Any Word"
             'Web Page End
         End If
         ' If the encoded text is blank but not empty, neither branch runs and the list keeps its
@@ -99,9 +97,7 @@ Public Class frmU2E
             UrduList.Items.Clear()
             If Not Dr.HasRows Then
                 'Web Page Start
-                BrowserTab.Navigate("about:blank")
-                BrowserTab.Document.Write("Found 0 Result")
-                BrowserTab.Refresh()
+                BrowserTab.DocumentText = "Found 0 Result"
                 'Web Page End
             End If
             ' DISTINCT still returns one word once per id, so adjacent repeats are skipped. For
@@ -113,6 +109,7 @@ Public Class frmU2E
                     MainAxil = Dr.Item("UrduWord")
                 End If
             End While
+            Dr.Close()
             If UrduList.Items.Count <> 0 Then
                 ' Selecting the first item fires SelectedIndexChanged, which renders its entry at
                 ' once.
@@ -155,10 +152,9 @@ Public Class frmU2E
                 MainString = MainString & "</table>"
                 MainString = MainString & "<hr>"
             End While
+            Dr.Close()
             MainString = MainString & "</body></html>"
-            BrowserTab.Navigate("about:blank")
-            BrowserTab.Document.Write(MainString)
-            BrowserTab.Refresh()
+            BrowserTab.DocumentText = MainString
             'Web Page End
         End If
     End Sub

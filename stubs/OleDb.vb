@@ -9,6 +9,7 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbConnection
         Public ConnectionString As String = ""
         Friend Db As SqliteConnection
+        Friend OpenReaders As Integer
 
         Public Sub Open()
             Dim m = Global.System.Text.RegularExpressions.Regex.Match(ConnectionString, "Data Source=([^;]*)", Global.System.Text.RegularExpressions.RegexOptions.IgnoreCase)
@@ -19,6 +20,7 @@ Namespace Global.System.Data.OleDb
         Public Sub Close()
             If Db IsNot Nothing Then Db.Close()
             Db = Nothing
+            OpenReaders = 0
         End Sub
     End Class
 
@@ -47,7 +49,7 @@ Namespace Global.System.Data.OleDb
 
         Public Function ExecuteReader() As OleDbDataReader
             Using r = Make().ExecuteReader()
-                Return New OleDbDataReader(r)
+                Return New OleDbDataReader(r, Connection)
             End Using
         End Function
 
@@ -56,13 +58,17 @@ Namespace Global.System.Data.OleDb
         End Function
     End Class
 
-    ' Holds every row of the result, so no SQLite statement stays open on the connection.
+    ' Holds every row of the result, so no SQLite statement stays open on the connection; it still
+    ' counts as open on its connection until Close, as a Jet reader does.
     Public Class OleDbDataReader
         Private Names As New Collections.Generic.Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
         Private Rows As New Collections.Generic.List(Of Object())
         Private Pos As Integer = -1
+        Private Con As OleDbConnection
 
-        Friend Sub New(ByVal r As SqliteDataReader)
+        Friend Sub New(ByVal r As SqliteDataReader, ByVal c As OleDbConnection)
+            Con = c
+            Con.OpenReaders += 1
             For i = 0 To r.FieldCount - 1
                 Names(r.GetName(i)) = i
             Next
@@ -85,6 +91,8 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Sub Close()
+            If Con IsNot Nothing Then Con.OpenReaders -= 1
+            Con = Nothing
         End Sub
 
         Default Public ReadOnly Property Item(ByVal name As String) As Object

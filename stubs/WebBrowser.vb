@@ -33,22 +33,6 @@ Namespace Global.System.Windows.Forms
                 DocumentText = ""
             End If
         End Sub
-
-        Public ReadOnly Property Document As WebBrowserDocument
-            Get
-                Return New WebBrowserDocument(Me)
-            End Get
-        End Property
-
-        Public Class WebBrowserDocument
-            Private Owner As WebBrowser
-            Friend Sub New(ByVal o As WebBrowser)
-                Owner = o
-            End Sub
-            Public Sub Write(ByVal html As String)
-                Owner.DocumentText &= html
-            End Sub
-        End Class
     End Class
 
 End Namespace

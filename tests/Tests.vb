@@ -1,5 +1,6 @@
-' Drives the program's own forms as a user does, on a copy of the shipped data file, and prints
-' one line per failure and "N passed, N failed".
+' Drives the program's own forms as a user does, on a copy of the shipped data file put beside the
+' program while the working directory is elsewhere, and prints one line per failure and
+' "N passed, N failed".
 Module Tests
     Dim Passed, Failed As Integer
     Dim Shown As New Collections.Generic.List(Of String)
@@ -43,10 +44,11 @@ Module Tests
         Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "lanlalin-test-" & Guid.NewGuid.ToString("N"))
         IO.Directory.CreateDirectory(dir)
         For Each n In {"SQDIICT.sqadb", "sbs.htm"}
-            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../src/bin/Debug/net48", n), IO.Path.Combine(dir, n))
+            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../src/bin/Debug/net48", n), IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, n), True)
         Next
         IO.Directory.SetCurrentDirectory(dir)
         F = Global.LanlaLin.My.MyProject.Forms
+        AddHandler Application.ThreadException, Sub(s, a) Check(False, "unhandled: " & a.Exception.ToString)
         Closer.Start()
         Run("start", AddressOf StartTest)
         Run("E2U", AddressOf E2UTest)
@@ -56,6 +58,7 @@ Module Tests
         Run("about", AddressOf AboutTest)
         Run("encchk", AddressOf EncChkTest)
         Run("exit", AddressOf ExitTest)
+        Run("bad data path", AddressOf BadPathTest)
         Console.WriteLine(Passed & " passed, " & Failed & " failed")
         Environment.Exit(If(Failed = 0, 0, 1))
     End Sub
@@ -67,6 +70,7 @@ Module Tests
         Check(DataCon.StpNoOfWords = 5 And DataCon.StpSearchMode = "Starting With", "Setup row seeded and read")
         Check(F.frmE2U.MdiParent Is F.frmMain And F.frmE2U.Visible, "frmE2U opens as MDI child")
         Check(Items(F.frmE2U.EnglishList) = "find", "first lookup of 'find' lists it once")
+        Check(DataCon.Con.OpenReaders = 0, "start and first lookup leave no reader open")
     End Sub
 
     Sub E2UTest()
@@ -74,6 +78,7 @@ Module Tests
         E.EnglishWord.Text = "cat" : Raise(E.EnglishWord, "OnLostFocus")
         Check(Items(E.EnglishList) = "cat,catch,cattle", "Starting With cat: " & Items(E.EnglishList))
         Check(E.BrowserTab.DocumentText.Contains("بلی"), "pane shows the meaning of cat")
+        Check(DataCon.Con.OpenReaders = 0, "E2U search and selection close their readers")
         DataCon.StpSearchMode = "Ending With" : E.EnglishWord.Text = "at" : Raise(E.EnglishWord, "OnLostFocus")
         Check(Items(E.EnglishList) = "bat,cat", "Ending With at: " & Items(E.EnglishList))
         DataCon.StpSearchMode = "Containing" : DataCon.StpNoOfWords = 2 : E.EnglishWord.Text = "at" : Raise(E.EnglishWord, "OnLostFocus")
@@ -91,12 +96,14 @@ Module Tests
         U.UrduWord.Text = "بلی" : Raise(U.UrduWord, "OnLostFocus")
         Check(Items(U.UrduList) = "بلی", "one word with two rows listed once")
         Check(U.BrowserTab.DocumentText.Contains("cat") And U.BrowserTab.DocumentText.Contains("kitten"), "pane shows both meanings")
+        Check(DataCon.Con.OpenReaders = 0, "U2E search and selection close their readers")
     End Sub
 
     Sub SetupTest()
         F.frmMain.btnPref.PerformClick() : Application.DoEvents()
         Dim S = F.frmSetup
         Check(S.NoOfWords.Value = 5 And S.SearchMode.Text = "Starting With" And S.SortedResult.Checked, "Preferences load the stored row")
+        Check(DataCon.Con.OpenReaders = 0, "Preferences close their reader")
         S.NoOfWords.Value = 9 : Shown.Clear()
         S.btnSave.PerformClick() : Application.DoEvents()
         Check(Shown.Contains("Feature Available in Registered Version"), "Save refused while unregistered")
@@ -141,5 +148,12 @@ Module Tests
         m.Show() : Application.DoEvents()
         m.ExitToolStripMenuItem.PerformClick()
         Check(m.IsDisposed And DataCon.Con.Db Is Nothing, "Exit menu disposes and closes the connection")
+    End Sub
+
+    Sub BadPathTest()
+        DataCon.CurDirPath = IO.Directory.GetCurrentDirectory : Shown.Clear()
+        Dim m = F.frmMain
+        m.Show() : Application.DoEvents()
+        Check(Shown.Contains("There is a Problem in Data Path.") And m.IsDisposed, "missing data file: message, then the window closes")
     End Sub
 End Module
