@@ -26,12 +26,9 @@ Namespace Global.System.Windows.Forms
             End Set
         End Property
 
+        ' Only file:/// pages are navigated to (MorePro); result pages are set through DocumentText.
         Public Sub Navigate(ByVal url As String)
-            If url.StartsWith("file:///") Then
-                DocumentText = IO.File.ReadAllText(url.Substring(8).Replace("\"c, IO.Path.DirectorySeparatorChar))
-            Else
-                DocumentText = ""
-            End If
+            DocumentText = IO.File.ReadAllText(url.Substring(8).Replace("\"c, IO.Path.DirectorySeparatorChar))
         End Sub
     End Class
 
