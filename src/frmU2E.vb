@@ -13,7 +13,7 @@ Public Class frmU2E
     Dim MainDTable As New DataTable
     Dim MainRowPos As Integer = 0
 
-    Private Sub frmE2U_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmU2E_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = frmMain.Icon
         ' The window cannot be shrunk below its designer size.
         Me.MinimumSize = Me.Size
@@ -102,11 +102,11 @@ Public Class frmU2E
             End If
             ' DISTINCT still returns one word once per id, so adjacent repeats are skipped. For
             ' example, rows (w1,1),(w1,2),(w2,3) list only w1 and w2.
-            Dim MainAxil As String = ""
+            Dim PrevStr As String = ""
             While Dr.Read()
-                If Not Dr.Item("UrduWord") = MainAxil Then
+                If Not Dr.Item("UrduWord") = PrevStr Then
                     UrduList.Items.Add(DataCon.DecryptString(Dr.Item("UrduWord")))
-                    MainAxil = Dr.Item("UrduWord")
+                    PrevStr = Dr.Item("UrduWord")
                 End If
             End While
             Dr.Close()
@@ -143,11 +143,11 @@ Public Class frmU2E
             While Dr.Read()
                 MainString = MainString & "<table border=""1"" cellpadding=""5"" cellspacing=""0"" style=""border-collapse: collapse"" bordercolor=""#111111"" width=""100%"">"
                 MainString = MainString & "<tr>"
-                MainString = MainString & "<td width=""50%"" dir=""ltr""><p align=""center""><font face=""" & DataCon.StpEnglishFontName & """ style=""font-size: " & CStr(DataCon.StpEnglishFontSize) & "pt"">" & Dr("UrduType") & "</font></td>"
-                MainString = MainString & "<td width=""50%"" dir=""rtl""><p align=""center""><font face=""" & DataCon.StpUrduFontName & """ style=""font-size: " & CStr(DataCon.StpUrduFontSize) & "pt"">" & DataCon.DecryptString(Dr("UrduWord")) & "</font></b></td>"
+                MainString = MainString & "<td width=""50%"" dir=""ltr""><p align=""center""><font face=""" & DataCon.StpEnglishFontName & """ style=""font-size: " & DataCon.StpEnglishFontSize & "pt"">" & Dr("UrduType") & "</font></td>"
+                MainString = MainString & "<td width=""50%"" dir=""rtl""><p align=""center""><font face=""" & DataCon.StpUrduFontName & """ style=""font-size: " & DataCon.StpUrduFontSize & "pt"">" & DataCon.DecryptString(Dr("UrduWord")) & "</font></b></td>"
                 MainString = MainString & "</tr>"
                 MainString = MainString & "<tr>"
-                MainString = MainString & "<td width=""100%"" colspan=""2'"" dir=""ltr""><p align=""center""><b><font face=""" & DataCon.StpEnglishFontName & """ style=""font-size: " & CStr(DataCon.StpEnglishFontSize) & "pt"">" & DataCon.DecryptString(Dr("EnglishMeaning")) & "</font></td>"
+                MainString = MainString & "<td width=""100%"" colspan=""2'"" dir=""ltr""><p align=""center""><b><font face=""" & DataCon.StpEnglishFontName & """ style=""font-size: " & DataCon.StpEnglishFontSize & "pt"">" & DataCon.DecryptString(Dr("EnglishMeaning")) & "</font></td>"
                 MainString = MainString & "</tr>"
                 MainString = MainString & "</table>"
                 MainString = MainString & "<hr>"
