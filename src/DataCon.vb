@@ -1,7 +1,7 @@
 ' Holds the program's shared database connection and display settings, and turns text to and from
 ' a substituted form. Make_Con only sets the connection string, so Con must be opened before
-' CheckSetupTable or SetupVerEQ, both of which run a query on it. CheckSetupTable adds a default
-' Setup row when the table is empty, so that SetupVerEQ, called after it, finds a row and copies
+' CheckSetupTable or LoadSetup, both of which run a query on it. CheckSetupTable adds a default
+' Setup row when the table is empty, so that LoadSetup, called after it, finds a row and copies
 ' its columns into the Stp fields, replacing their initial values. EncryptString and DecryptString
 ' are mirror tables of single-character replacements done with String.Replace.
 Imports System.Data.OleDb
@@ -20,7 +20,7 @@ Module DataCon
     'Setup Tabel Data
     Public StpEnglishFontName As String = "Arial"
     ''' <summary>
-    ''' These values stay in effect only until SetupVerEQ reads a Setup row; after that, each one
+    ''' These values stay in effect only until LoadSetup reads a Setup row; after that, each one
     ''' holds the stored column value.
     ''' </summary>
     Public StpEnglishFontSize As Integer = 12
@@ -28,7 +28,7 @@ Module DataCon
     Public StpUrduFontSize As Integer = 14
     ''' <summary>
     ''' The first-run row written by CheckSetupTable stores 5 here and 'Starting With' for the
-    ''' search mode, so after CheckSetupTable and then SetupVerEQ this field becomes 5 rather than
+    ''' search mode, so after CheckSetupTable and then LoadSetup this field becomes 5 rather than
     ''' 50.
     ''' </summary>
     Public StpNoOfWords As Integer = 50
@@ -68,7 +68,7 @@ Module DataCon
             SQLComm.Connection = Con
             SQLComm.CommandText = SQLStr
             ' If the insert fails, the user sees a message and the table stays empty, so
-            ' SetupVerEQ finds no row and the field defaults remain in use.
+            ' LoadSetup finds no row and the field defaults remain in use.
             Try
                 SQLComm.ExecuteNonQuery()
             Catch e As Exception
@@ -295,7 +295,7 @@ Module DataCon
     ''' Loads the stored settings into the Stp fields; it is meant to run after CheckSetupTable so
     ''' that a row exists. It needs Con to be open.
     ''' </summary>
-    Public Sub SetupVerEQ()
+    Public Sub LoadSetup()
         Dim SetCheck As New OleDbCommand
         SetCheck = New OleDbCommand
         SetCheck.Connection = Con

@@ -1,5 +1,5 @@
-' Runs the main MDI window. At load it opens the shared DataCon connection, runs the setup and
-' version checks, shows RegInf modally when DataCon.VersInf is 1, then opens frmE2U as a child.
+' Runs the main MDI window. At load it opens the shared DataCon connection, seeds and loads the
+' settings, shows RegInf modally when DataCon.VersInf is 1, then opens frmE2U as a child.
 ' Each button and its matching menu item give the same default form instance this window as
 ' MdiParent and show it, so both routes reach one child window. The Disposed handler closes the
 ' connection, and both exit routes reach it by calling Dispose.
@@ -26,7 +26,7 @@ Public Class frmMain
             Exit Sub
         End Try
         DataCon.CheckSetupTable()
-        DataCon.SetupVerEQ()
+        DataCon.LoadSetup()
         If My.Application.CommandLineArgs.Contains("/EncChk") Then
             EncChk.MdiParent = Me
             EncChk.Show()

@@ -2,7 +2,7 @@
 ' the Defaults button refill the controls, and Save writes all eight values back to the row with
 ' id 1. Load and save share the form-level command and reader fields, and each handler builds a
 ' new command on the shared connection DataCon.Con. Saving is refused when VersInf is 1, and
-' SetupVerEQ runs after a successful update.
+' LoadSetup runs after a successful update.
 Imports System.Data.OleDb
 Public Class frmSetup
 
@@ -76,7 +76,7 @@ Public Class frmSetup
         Cm.Parameters.AddWithValue("@SearchInterval", SearchInterval.Text)
         Try
             Cm.ExecuteNonQuery()
-            SetupVerEQ()
+            LoadSetup()
             MsgBox("Saved Seccessful!")
         Catch ex As Exception
             MsgBox("Saving Failed... Due to duplicate record")

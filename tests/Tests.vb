@@ -107,7 +107,7 @@ Module Tests
         S.NoOfWords.Value = 9 : Shown.Clear()
         S.btnSave.PerformClick() : Application.DoEvents()
         Check(Shown.Contains("Feature Available in Registered Version"), "Save refused while unregistered")
-        DataCon.SetupVerEQ()
+        DataCon.LoadSetup()
         Check(DataCon.StpNoOfWords = 5, "Setup row unchanged")
         S.UrduFontSize.Text = "12a" : Shown.Clear() : Raise(S.UrduFontSize, "OnLeave")
         Check(Shown.Contains("Invalid Size"), "non-numeric size refused")
