@@ -48,7 +48,6 @@ Module DataCon
     ''' </summary>
     Public Sub CheckSetupTable()
         Dim SetCheck As New OleDbCommand
-        SetCheck = New OleDbCommand
         SetCheck.Connection = Con
         SetCheck.CommandText = "SELECT * FROM Setup"
         ' Needs Con to be open already; an exception here is not caught, because the Try below
@@ -64,7 +63,6 @@ Module DataCon
             ' not the Stp fields, so they do not follow any change to the field initializers.
             SQLStr = "Insert Into Setup(EnglishFontName,EnglishFontSize,UrduFontName,UrduFontSize,NoOfWords,SortedResult,SearchMode,ID,SearchInterval) Values('Arial',12,'Nafees Web Naskh',14,5,True,'Starting With',1,'On Completion')"
             Dim SQLComm As New OleDbCommand
-            SQLComm = New OleDbCommand
             SQLComm.Connection = Con
             SQLComm.CommandText = SQLStr
             ' If the insert fails, the user sees a message and the table stays empty, so
@@ -297,7 +295,6 @@ Module DataCon
     ''' </summary>
     Public Sub LoadSetup()
         Dim SetCheck As New OleDbCommand
-        SetCheck = New OleDbCommand
         SetCheck.Connection = Con
         SetCheck.CommandText = "SELECT * FROM Setup"
         Dim SetCheckRead As OleDbDataReader = SetCheck.ExecuteReader

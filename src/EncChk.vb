@@ -49,13 +49,12 @@ Public Class EncChk
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         Dim Cmd As New OleDbCommand
-        Dim Cm2 As New OleDbCommand
+        Dim Cm2 As OleDbCommand
 
         ' Value is reset before Maximum changes so it stays inside the bar's range while the new
         ' maximum is set.
         ProgressBar1.Value = 0
 
-        Cmd = New OleDbCommand
         ' ExecuteReader needs an already open connection; nothing in this form opens or closes
         ' DataCon.Con.
         Cmd.Connection = DataCon.Con
@@ -86,8 +85,7 @@ Public Class EncChk
             Cm2.Connection = DataCon.Con
             ' OLE DB binds "?" markers by position, so the parameters below must be added in the
             ' order EnglishWord, UrduMeaning, ID.
-            Dim Strr2 As String = "Update EnglishToUrdu Set EnglishWord=?, UrduMeaning=? where ID=?"
-            Cm2.CommandText = Strr2
+            Cm2.CommandText = "Update EnglishToUrdu Set EnglishWord=?, UrduMeaning=? where ID=?"
             Cm2.Parameters.AddWithValue("?", EW)
             Cm2.Parameters.AddWithValue("?", UM)
             Cm2.Parameters.AddWithValue("?", ID)
@@ -106,11 +104,9 @@ Public Class EncChk
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim Cmd As New OleDbCommand
-        Dim Cm2 As New OleDbCommand
 
         ProgressBar1.Value = 0
 
-        Cmd = New OleDbCommand
         Cmd.Connection = DataCon.Con
         Cmd.CommandText = "Select Max(ID) as MaxID From EnglishToUrdu"
         Dim Rd As OleDbDataReader = Cmd.ExecuteReader
@@ -146,11 +142,10 @@ Public Class EncChk
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Dim Cmd As New OleDbCommand
-        Dim Cm2 As New OleDbCommand
+        Dim Cm2 As OleDbCommand
 
         ProgressBar1.Value = 0
 
-        Cmd = New OleDbCommand
         Cmd.Connection = DataCon.Con
         Cmd.CommandText = "Select Max(ID) as MaxID From UrduToEnglish"
         Dim Rd As OleDbDataReader = Cmd.ExecuteReader
@@ -168,16 +163,13 @@ Public Class EncChk
         While Rd.Read
             Dim ID As Integer = Rd("ID")
             ProgressBar1.Value = ID
-            ' Here EW holds the Urdu word and UM the English meaning, matching the UrduWord,
-            ' EnglishMeaning order of the parameters below.
-            Dim EW As String = DataCon.EncryptString(Rd("OriginalUW"))
-            Dim UM As String = DataCon.EncryptString(Rd("OriginalEM"))
+            Dim UW As String = DataCon.EncryptString(Rd("OriginalUW"))
+            Dim EM As String = DataCon.EncryptString(Rd("OriginalEM"))
             Cm2 = New OleDbCommand
             Cm2.Connection = DataCon.Con
-            Dim Strr2 As String = "Update UrduToEnglish Set UrduWord=?, EnglishMeaning=? where ID=?"
-            Cm2.CommandText = Strr2
-            Cm2.Parameters.AddWithValue("?", EW)
-            Cm2.Parameters.AddWithValue("?", UM)
+            Cm2.CommandText = "Update UrduToEnglish Set UrduWord=?, EnglishMeaning=? where ID=?"
+            Cm2.Parameters.AddWithValue("?", UW)
+            Cm2.Parameters.AddWithValue("?", EM)
             Cm2.Parameters.AddWithValue("?", ID)
             Try
                 Cm2.ExecuteNonQuery()
@@ -192,11 +184,9 @@ Public Class EncChk
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Dim Cmd As New OleDbCommand
-        Dim Cm2 As New OleDbCommand
 
         ProgressBar1.Value = 0
 
-        Cmd = New OleDbCommand
         Cmd.Connection = DataCon.Con
         Cmd.CommandText = "Select Max(ID) as MaxID From UrduToEnglish"
         Dim Rd As OleDbDataReader = Cmd.ExecuteReader
