@@ -57,14 +57,11 @@ Module DataCon
             ' The reader must be closed before the insert runs on the same connection, since an
             ' OLE DB connection cannot execute a second command while a reader is open on it.
             SetCheckRead.Close()
-            'Make SQl String
-            Dim SQLStr As String
             ' ID is fixed at 1, and True is a Jet SQL boolean literal; the values are literals,
             ' not the Stp fields, so they do not follow any change to the field initializers.
-            SQLStr = "Insert Into Setup(EnglishFontName,EnglishFontSize,UrduFontName,UrduFontSize,NoOfWords,SortedResult,SearchMode,ID,SearchInterval) Values('Arial',12,'Nafees Web Naskh',14,5,True,'Starting With',1,'On Completion')"
             Dim SQLComm As New OleDbCommand
             SQLComm.Connection = Con
-            SQLComm.CommandText = SQLStr
+            SQLComm.CommandText = "Insert Into Setup(EnglishFontName,EnglishFontSize,UrduFontName,UrduFontSize,NoOfWords,SortedResult,SearchMode,ID,SearchInterval) Values('Arial',12,'Nafees Web Naskh',14,5,True,'Starting With',1,'On Completion')"
             ' If the insert fails, the user sees a message and the table stays empty, so
             ' LoadSetup finds no row and the field defaults remain in use.
             Try

@@ -41,14 +41,14 @@ Public Class frmSetup
         ' Both font buttons share FontDialog1, which keeps the last chosen font between calls. A
         ' 14.25-point choice writes "14.25" into the size box.
         If FontDialog1.ShowDialog = vbOK Then
-            UrduFontName.Text = FontDialog1.Font.Name.ToString
+            UrduFontName.Text = FontDialog1.Font.Name
             UrduFontSize.Text = FontDialog1.Font.Size.ToString
         End If
     End Sub
 
     Private Sub btnEnglishFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnglishFont.Click
         If FontDialog1.ShowDialog = vbOK Then
-            EnglishFontName.Text = FontDialog1.Font.Name.ToString
+            EnglishFontName.Text = FontDialog1.Font.Name
             EnglishFontSize.Text = FontDialog1.Font.Size.ToString
         End If
     End Sub
@@ -60,12 +60,10 @@ Public Class frmSetup
         End If
         Cm = New OleDbCommand
         Cm.Connection = DataCon.Con
-        Dim Str As String
         ' OleDb binds the ? markers by position and ignores the parameter names, so the
         ' AddWithValue calls below must stay in this order. Font sizes are sent as text, exactly
         ' as typed.
-        Str = "Update Setup Set UrduFontName=?,UrduFontSize=?,EnglishFontName=?,EnglishFontSize=?,NoOfWords=?,SortedResult=?,SearchMode=?,SearchInterval=? where id=1"
-        Cm.CommandText = Str
+        Cm.CommandText = "Update Setup Set UrduFontName=?,UrduFontSize=?,EnglishFontName=?,EnglishFontSize=?,NoOfWords=?,SortedResult=?,SearchMode=?,SearchInterval=? where id=1"
         Cm.Parameters.AddWithValue("@UrduFontName", UrduFontName.Text)
         Cm.Parameters.AddWithValue("@UrduFontSize", UrduFontSize.Text)
         Cm.Parameters.AddWithValue("@EnglishFontName", EnglishFontName.Text)
@@ -100,17 +98,16 @@ Public Class frmSetup
     End Sub
 
     Private Sub UrduFontSize_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles UrduFontSize.Leave
-        ' IsNumeric returns a Boolean, so comparing it with 0 is true for text that is not
-        ' numeric, such as "12a" or an empty box, and focus returns to the box. The English size
-        ' handler below works the same way.
-        If IsNumeric(UrduFontSize.Text) = 0 Then
+        ' Text that is not numeric, such as "12a" or an empty box, is refused and focus returns
+        ' to the box. The English size handler below works the same way.
+        If Not IsNumeric(UrduFontSize.Text) Then
             MsgBox("Invalid Size")
             UrduFontSize.Focus()
         End If
     End Sub
 
     Private Sub EnglishFontSize_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnglishFontSize.Leave
-        If IsNumeric(EnglishFontSize.Text) = 0 Then
+        If Not IsNumeric(EnglishFontSize.Text) Then
             MsgBox("Invalid Size")
             EnglishFontSize.Focus()
         End If
